@@ -68,6 +68,22 @@ Public Class Form4
         End If
     End Sub
 
+    Private Sub NewEquationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewEquationToolStripMenuItem.Click
+        RichTextBox1.Clear()
+        RichTextBox2.Clear()
+    End Sub
+
+    Private Sub ClearEquationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearEquationToolStripMenuItem.Click
+        RichTextBox1.Clear()
+    End Sub
+
+    Private Sub SaveEquationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveEquationToolStripMenuItem.Click
+        SaveFileDialog1.Filter = "TXT Files(*.txt)|*.txt"
+        If (SaveFileDialog1.ShowDialog <> System.Windows.Forms.DialogResult.Cancel) Then
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, RichTextBox2.Text, False)
+        End If
+    End Sub
+
     Private Sub ExitUOfficeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitUOfficeToolStripMenuItem.Click
         End
     End Sub
