@@ -89,10 +89,10 @@ Public Class Form4
     End Sub
 
     Private Sub ExitUOfficeEquationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitUOfficeEquationToolStripMenuItem.Click
-        ' Close raises FormClosing first. If the user answers Yes, this form stays open, yet Form1
-        ' is still shown.
+        ' Close raises FormClosing first. If the user answers Yes, this form stays open and Form1
+        ' is not shown.
         Me.Close()
-        Form1.Show()
+        If Not Me.Visible Then Form1.Show()
     End Sub
 
     Private Sub AboutUOfficeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutUOfficeToolStripMenuItem.Click

@@ -58,6 +58,7 @@ Public Class Form5
         Dim lFont As System.Drawing.Font
         lFont = New System.Drawing.Font("arial", 13, FontStyle.Regular)
         e.Graphics.DrawString(rtf.Text, lFont, Brushes.Black, 100, 100)
+        lFont.Dispose()
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
@@ -116,10 +117,10 @@ Public Class Form5
     End Sub
 
     Private Sub ExitUOfficeSpreadToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitUOfficeSpreadToolStripMenuItem.Click
-        ' Close raises FormClosing first. If the user answers Yes there, this form stays open, but
-        ' Form1 is still shown.
+        ' Close raises FormClosing first. If the user answers Yes there, this form stays open and
+        ' Form1 is not shown.
         Me.Close()
-        Form1.Show()
+        If Not Me.Visible Then Form1.Show()
 
     End Sub
 

@@ -45,7 +45,7 @@ Public Class HomeTests
         If reply IsNot Nothing Then Answer(Nothing, reply)
         CType(Member(window, item), ToolStripItem).PerformClick()
         Assert.Equal(staysOpen, window.Visible)
-        Assert.True(Forms.Form1.Visible)
+        Assert.Equal(Not staysOpen, Forms.Form1.Visible)
     End Sub
 
     <Theory>
