@@ -50,7 +50,7 @@ Partial Class Form5
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
         Me.rtf = New System.Windows.Forms.RichTextBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CutToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectEntireSpreadsheetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -258,15 +258,15 @@ Partial Class Form5
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.CutToolStripMenuItem2, Me.SelectEntireSpreadsheetToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.CutToolStripMenuItem2, Me.SelectEntireSpreadsheetToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(247, 100)
         '
-        'CutToolStripMenuItem1
+        'CopyToolStripMenuItem1
         '
-        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
-        Me.CutToolStripMenuItem1.Size = New System.Drawing.Size(246, 24)
-        Me.CutToolStripMenuItem1.Text = "Copy"
+        Me.CopyToolStripMenuItem1.Name = "CopyToolStripMenuItem1"
+        Me.CopyToolStripMenuItem1.Size = New System.Drawing.Size(246, 24)
+        Me.CopyToolStripMenuItem1.Text = "Copy"
         '
         'PasteToolStripMenuItem1
         '
@@ -472,7 +472,7 @@ Partial Class Form5
     Friend WithEvents ExitUOfficeSpreadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutUOfficeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectEntireSpreadsheetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem

@@ -69,7 +69,7 @@ Public Class Form5
         Form3.Show()
     End Sub
 
-    Private Sub CutToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CutToolStripMenuItem1.Click
+    Private Sub CopyToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
         rtf.Copy()
     End Sub
 

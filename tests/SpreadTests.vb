@@ -54,7 +54,7 @@ Public Class SpreadTests
 
     <Theory>
     <InlineData("SelectAllToolStripMenuItem", "CopyToolStripMenuItem", "CutToolStripMenuItem", "PasteToolStripMenuItem")>
-    <InlineData("SelectEntireSpreadsheetToolStripMenuItem", "CutToolStripMenuItem1", "CutToolStripMenuItem2", "PasteToolStripMenuItem1")>
+    <InlineData("SelectEntireSpreadsheetToolStripMenuItem", "CopyToolStripMenuItem1", "CutToolStripMenuItem2", "PasteToolStripMenuItem1")>
     Sub SelectCopyCutAndPaste(selectAll As String, copy As String, cut As String, paste As String)
         CType(Member(sheet, selectAll), ToolStripItem).PerformClick()
         Assert.Equal("a;b;c", sheet.rtf.SelectedText)
