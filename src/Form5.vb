@@ -129,8 +129,7 @@ Public Class Form5
     ''' the close go ahead.
     ''' </summary>
     Private Sub Form5_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim msg As Integer = 0
-        msg = MsgBox("Do you want to save your work before quitting?", MsgBoxStyle.YesNo, "Save work?")
+        Dim msg As MsgBoxResult = MsgBox("Do you want to save your work before quitting?", MsgBoxStyle.YesNo, "Save work?")
         If msg = MsgBoxResult.Yes Then
             e.Cancel = True
         End If
